@@ -1,0 +1,149 @@
+Public Class frmSet
+    Dim Mess As String = ""
+    ReadOnly TNumber As Integer = 30
+    Dim NNumber As Integer = 0
+    Public Can As String = ""
+
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' Four characters pass; only three or fewer are rejected.
+        If txtPassWord1.Text.Length < 4 Then
+            txtMessage.Text = "密码位数应大于4位"
+            Exit Sub
+        End If
+        ' On a mismatch both boxes are emptied so the user retypes both.
+        If txtPassWord1.Text <> txtPassWord2.Text Then
+            txtMessage.Text = "两次密码不一样，请重新输入"
+            txtPassWord1.Text = ""
+            txtPassWord2.Text = ""
+            Exit Sub
+        Else
+            ' Locking does not store the password; only the save actions call SetText.
+            Me.Hide()
+            frmMain.Show()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The timer keeps its default 100 ms interval, so 30 ticks clear a message after about 3
+    ''' seconds.
+    ''' </summary>
+    Private Sub TimeMessage_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeMessage.Tick
+        If txtMessage.Text = "" Then
+            Exit Sub
+        End If
+        ' A new text restarts the count. If the same text is set again after it was cleared, the
+        ' count is already past 30 and it disappears on the next tick.
+        If Mess <> txtMessage.Text Then
+            NNumber = 0
+            Mess = txtMessage.Text
+        End If
+        NNumber = NNumber + 1
+        ' This also catches a count that has run past TNumber.
+        If NNumber = TNumber Or NNumber > TNumber Then
+            txtMessage.Text = ""
+        End If
+    End Sub
+
+    Private Sub 退出软件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出软件ToolStripMenuItem.Click
+
+        If DialogResult.Yes = MessageBox.Show("是否退出？", Application.CompanyName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) Then
+            Application.Exit()
+        End If
+    End Sub
+
+    Private Sub QToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QToolStripMenuItem.Click
+        ' ShowDialog fails on a form that is already visible, so any open copy is closed first.
+        frmHelp.Close()
+        frmHelp.Text = "捐赠我们"
+        frmHelp.ShowDialog()
+    End Sub
+
+    Private Sub 软件更新ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 软件更新ToolStripMenuItem.Click
+        frmHelp.Close()
+        frmHelp.Text = "软件更新"
+        frmHelp.ShowDialog()
+    End Sub
+
+    Private Sub 定制功能ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 定制功能ToolStripMenuItem.Click
+        frmHelp.Close()
+        frmHelp.Text = "定制功能"
+        frmHelp.ShowDialog()
+    End Sub
+    Private Sub 超级口令ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        frmHelp.Close()
+        frmHelp.Text = "超级口令"
+        frmHelp.ShowDialog()
+    End Sub
+
+
+    Private Sub frmSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' This runs the form's Load now while it stays hidden.
+        frmSetLock.Show()
+        frmSetLock.Hide()
+        Dim tool As New Tools
+        Dim PassWord As String = tool.GetText()
+        txtPassWord1.Text = PassWord
+        txtPassWord2.Text = PassWord
+        '显示
+        Try
+
+            ' With no arguments, Item(0) throws and the empty Catch keeps the settings window
+            ' open; R=WinRun goes straight to the lock.
+            Dim m As String = My.Application.CommandLineArgs.Item(0)
+            If m = "R=WinRun" Then
+                Me.Hide()
+                frmMain.Show()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If txtPassWord1.Text.Length < 4 Then
+            txtMessage.Text = "密码位数应大于4位"
+            Exit Sub
+        End If
+        If txtPassWord1.Text <> txtPassWord2.Text Then
+            txtMessage.Text = "两次密码不一样，请重新输入"
+            txtPassWord1.Text = ""
+            txtPassWord2.Text = ""
+            Exit Sub
+        End If
+        Dim tool As New Tools
+        tool.SetText(txtPassWord1.Text)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Dim tool As New Tools
+        tool.OnWindowsRun()
+        txtMessage.Text = "设置成功,安全提示请允许"
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Dim tool As New Tools
+        tool.NoOnWindowsRun()
+        txtMessage.Text = "取消成功"
+    End Sub
+
+    Private Sub WwToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WwToolStripMenuItem1.Click
+        If txtPassWord1.Text.Length < 4 Then
+            txtMessage.Text = "密码位数应大于4位"
+            Exit Sub
+        End If
+        If txtPassWord1.Text <> txtPassWord2.Text Then
+            txtMessage.Text = "两次密码不一样，请重新输入"
+            txtPassWord1.Text = ""
+            txtPassWord2.Text = ""
+            Exit Sub
+        End If
+        Dim tool As New Tools
+        tool.SetText(txtPassWord1.Text)
+    End Sub
+
+    Private Sub 定制锁屏界面ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 定制锁屏界面ToolStripMenuItem.Click
+        frmSetLock.Close()
+        frmSetLock.ShowDialog()
+    End Sub
+End Class
