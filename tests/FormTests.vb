@@ -67,35 +67,24 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Sub SaveRejectsShortAndDifferentPassWords()
+    Sub SaveButtonAndMenuCheckThenKeepPassWord()
         Dim f As frmSet = MyProject.Forms.frmSet
         f.Show()
-        TypePassWord("123", "123")
-        f.btnSave.PerformClick()
-        Assert.Equal("密码位数应大于4位", f.txtMessage.Text)
-        Assert.Equal("", New Tools().GetText())
-
-        TypePassWord("1234", "4321")
-        f.btnSave.PerformClick()
-        Assert.Equal("两次密码不一样，请重新输入", f.txtMessage.Text)
-        Assert.Equal("", f.txtPassWord1.Text & f.txtPassWord2.Text)
-        Assert.Equal("", New Tools().GetText())
-    End Sub
-
-    <Fact>
-    Sub SaveMenuChecksAndKeepsPassWord()
-        Dim f As frmSet = MyProject.Forms.frmSet
-        f.Show()
-        TypePassWord("12", "12")
-        f.WwToolStripMenuItem1.PerformClick()
-        Assert.Equal("密码位数应大于4位", f.txtMessage.Text)
-        TypePassWord("abcd", "abce")
-        f.WwToolStripMenuItem1.PerformClick()
-        Assert.Equal("两次密码不一样，请重新输入", f.txtMessage.Text)
-        Assert.Equal("", New Tools().GetText())
-        TypePassWord("abcd", "abcd")
-        f.WwToolStripMenuItem1.PerformClick()
-        Assert.Equal("abcd", New Tools().GetText())
+        Dim saved As String = ""
+        For Each save As Action In {Sub() f.btnSave.PerformClick(), Sub() f.WwToolStripMenuItem1.PerformClick()}
+            TypePassWord("123", "123")
+            save()
+            Assert.Equal("密码位数应大于4位", f.txtMessage.Text)
+            TypePassWord("1234", "4321")
+            save()
+            Assert.Equal("两次密码不一样，请重新输入", f.txtMessage.Text)
+            Assert.Equal("", f.txtPassWord1.Text & f.txtPassWord2.Text)
+            Assert.Equal(saved, New Tools().GetText())
+            saved &= "abcd"
+            TypePassWord(saved, saved)
+            save()
+            Assert.Equal(saved, New Tools().GetText())
+        Next
     End Sub
 
     <Fact>
