@@ -31,8 +31,7 @@ Public Class frmSet
         If txtMessage.Text = "" Then
             Exit Sub
         End If
-        ' A new text restarts the count. If the same text is set again after it was cleared, the
-        ' count is already past 30 and it disappears on the next tick.
+        ' A new text restarts the count, and so does the same text set again after it was cleared.
         If Mess <> txtMessage.Text Then
             NNumber = 0
             Mess = txtMessage.Text
@@ -41,6 +40,7 @@ Public Class frmSet
         ' This also catches a count that has run past TNumber.
         If NNumber = TNumber Or NNumber > TNumber Then
             txtMessage.Text = ""
+            Mess = ""
         End If
     End Sub
 
@@ -92,7 +92,8 @@ Public Class frmSet
             ' open; R=WinRun goes straight to the lock.
             Dim m As String = My.Application.CommandLineArgs.Item(0)
             If m = "R=WinRun" Then
-                Me.Hide()
+                ' Hide in Load is undone when the start shows this form, so it hides after that.
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
                 frmMain.Show()
             End If
         Catch ex As Exception

@@ -137,8 +137,10 @@ Public Class FormTests
         ' The argument that `mono part.exe R=WinRun` gives.
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({"R=WinRun"}))
         MyProject.Forms.frmSet.Show()
+        Application.DoEvents()
         Dim lock As frmMain = MyProject.Forms.frmMain
         Assert.True(lock.Visible)
+        Assert.False(MyProject.Forms.frmSet.Visible)
         lock.txtPassWord.Text = "5678"
         lock.btnOk.PerformClick()
         Assert.False(lock.Visible)
@@ -199,6 +201,9 @@ Public Class FormTests
         Assert.Equal("b", f.txtMessage.Text)
         Raise(f.TimeMessage, "OnTick", EventArgs.Empty)
         Assert.Equal("", f.txtMessage.Text)
+        f.txtMessage.Text = "b"
+        Raise(f.TimeMessage, "OnTick", EventArgs.Empty)
+        Assert.Equal("b", f.txtMessage.Text)
     End Sub
 
     <Fact>
