@@ -32,12 +32,12 @@ Partial Class frmSet
         Me.txtMessage = New System.Windows.Forms.Label()
         Me.TimeMessage = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.WwToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WwToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.文件ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.保存密码ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.退出软件ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.定制锁屏界面ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.帮助ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.QToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.捐赠我们ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.软件更新ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.定制功能ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.btnSave = New System.Windows.Forms.Button()
@@ -113,26 +113,26 @@ Partial Class frmSet
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("微软雅黑", 14.0!)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WwToolStripMenuItem, Me.帮助ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.文件ToolStripMenuItem, Me.帮助ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(337, 33)
         Me.MenuStrip1.TabIndex = 7
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'WwToolStripMenuItem
+        '文件ToolStripMenuItem
         '
-        Me.WwToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WwToolStripMenuItem1, Me.退出软件ToolStripMenuItem, Me.定制锁屏界面ToolStripMenuItem})
-        Me.WwToolStripMenuItem.Font = New System.Drawing.Font("微软雅黑", 14.0!)
-        Me.WwToolStripMenuItem.Name = "WwToolStripMenuItem"
-        Me.WwToolStripMenuItem.Size = New System.Drawing.Size(62, 29)
-        Me.WwToolStripMenuItem.Text = "文件"
+        Me.文件ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.保存密码ToolStripMenuItem, Me.退出软件ToolStripMenuItem, Me.定制锁屏界面ToolStripMenuItem})
+        Me.文件ToolStripMenuItem.Font = New System.Drawing.Font("微软雅黑", 14.0!)
+        Me.文件ToolStripMenuItem.Name = "文件ToolStripMenuItem"
+        Me.文件ToolStripMenuItem.Size = New System.Drawing.Size(62, 29)
+        Me.文件ToolStripMenuItem.Text = "文件"
         '
-        'WwToolStripMenuItem1
+        '保存密码ToolStripMenuItem
         '
-        Me.WwToolStripMenuItem1.Name = "WwToolStripMenuItem1"
-        Me.WwToolStripMenuItem1.Size = New System.Drawing.Size(198, 30)
-        Me.WwToolStripMenuItem1.Text = "保存密码"
+        Me.保存密码ToolStripMenuItem.Name = "保存密码ToolStripMenuItem"
+        Me.保存密码ToolStripMenuItem.Size = New System.Drawing.Size(198, 30)
+        Me.保存密码ToolStripMenuItem.Text = "保存密码"
         '
         '退出软件ToolStripMenuItem
         '
@@ -148,16 +148,16 @@ Partial Class frmSet
         '
         '帮助ToolStripMenuItem
         '
-        Me.帮助ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QToolStripMenuItem, Me.软件更新ToolStripMenuItem, Me.定制功能ToolStripMenuItem})
+        Me.帮助ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.捐赠我们ToolStripMenuItem, Me.软件更新ToolStripMenuItem, Me.定制功能ToolStripMenuItem})
         Me.帮助ToolStripMenuItem.Name = "帮助ToolStripMenuItem"
         Me.帮助ToolStripMenuItem.Size = New System.Drawing.Size(62, 29)
         Me.帮助ToolStripMenuItem.Text = "帮助"
         '
-        'QToolStripMenuItem
+        '捐赠我们ToolStripMenuItem
         '
-        Me.QToolStripMenuItem.Name = "QToolStripMenuItem"
-        Me.QToolStripMenuItem.Size = New System.Drawing.Size(160, 30)
-        Me.QToolStripMenuItem.Text = "捐赠我们"
+        Me.捐赠我们ToolStripMenuItem.Name = "捐赠我们ToolStripMenuItem"
+        Me.捐赠我们ToolStripMenuItem.Size = New System.Drawing.Size(160, 30)
+        Me.捐赠我们ToolStripMenuItem.Text = "捐赠我们"
         '
         '软件更新ToolStripMenuItem
         '
@@ -237,12 +237,12 @@ Partial Class frmSet
     Friend WithEvents txtMessage As System.Windows.Forms.Label
     Friend WithEvents TimeMessage As System.Windows.Forms.Timer
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents WwToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WwToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 保存密码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents 退出软件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents QToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 捐赠我们ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 软件更新ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 定制功能ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel

@@ -51,7 +51,7 @@ Public Class frmSet
         End If
     End Sub
 
-    Private Sub QToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QToolStripMenuItem.Click
+    Private Sub 捐赠我们ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 捐赠我们ToolStripMenuItem.Click
         ' ShowDialog fails on a form that is already visible, so any open copy is closed first.
         frmHelp.Close()
         frmHelp.Text = "捐赠我们"
@@ -128,7 +128,7 @@ Public Class frmSet
         txtMessage.Text = "取消成功"
     End Sub
 
-    Private Sub WwToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WwToolStripMenuItem1.Click
+    Private Sub 保存密码ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存密码ToolStripMenuItem.Click
         If txtPassWord1.Text.Length < 4 Then
             txtMessage.Text = "密码位数应大于4位"
             Exit Sub

@@ -71,7 +71,7 @@ Public Class FormTests
         Dim f As frmSet = MyProject.Forms.frmSet
         f.Show()
         Dim saved As String = ""
-        For Each save As Action In {Sub() f.btnSave.PerformClick(), Sub() f.WwToolStripMenuItem1.PerformClick()}
+        For Each save As Action In {Sub() f.btnSave.PerformClick(), Sub() f.保存密码ToolStripMenuItem.PerformClick()}
             TypePassWord("123", "123")
             save()
             Assert.Equal("密码位数应大于4位", f.txtMessage.Text)
@@ -169,7 +169,7 @@ Public Class FormTests
     Sub HelpDialogsShowTheirMessageAndClose()
         Dim f As frmSet = MyProject.Forms.frmSet
         f.Show()
-        Dim cases = {Tuple.Create(f.QToolStripMenuItem, "捐赠我们", "请捐赠我们", "btnOk"),
+        Dim cases = {Tuple.Create(f.捐赠我们ToolStripMenuItem, "捐赠我们", "请捐赠我们", "btnOk"),
                      Tuple.Create(f.软件更新ToolStripMenuItem, "软件更新", "下载最新版本", "btnCans"),
                      Tuple.Create(f.定制功能ToolStripMenuItem, "定制功能", "定制软件", "btnOk")}
         For Each c In cases
