@@ -23,21 +23,21 @@ Partial Class frmHelp
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHelp))
-        Me.RichPan1 = New System.Windows.Forms.RichTextBox()
+        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.btnOk = New System.Windows.Forms.Button()
-        Me.btnCans = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'RichPan1
+        'RichTextBox1
         '
-        Me.RichPan1.BackColor = System.Drawing.SystemColors.Control
-        Me.RichPan1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.RichPan1.Font = New System.Drawing.Font("宋体", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.RichPan1.Location = New System.Drawing.Point(2, 2)
-        Me.RichPan1.Name = "RichPan1"
-        Me.RichPan1.Size = New System.Drawing.Size(335, 163)
-        Me.RichPan1.TabIndex = 0
-        Me.RichPan1.Text = ""
+        Me.RichTextBox1.BackColor = System.Drawing.SystemColors.Control
+        Me.RichTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RichTextBox1.Font = New System.Drawing.Font("宋体", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.RichTextBox1.Location = New System.Drawing.Point(2, 2)
+        Me.RichTextBox1.Name = "RichTextBox1"
+        Me.RichTextBox1.Size = New System.Drawing.Size(335, 163)
+        Me.RichTextBox1.TabIndex = 0
+        Me.RichTextBox1.Text = ""
         '
         'btnOk
         '
@@ -49,24 +49,24 @@ Partial Class frmHelp
         Me.btnOk.Text = "确定"
         Me.btnOk.UseVisualStyleBackColor = True
         '
-        'btnCans
+        'btnCancel
         '
-        Me.btnCans.Font = New System.Drawing.Font("宋体", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.btnCans.Location = New System.Drawing.Point(185, 171)
-        Me.btnCans.Name = "btnCans"
-        Me.btnCans.Size = New System.Drawing.Size(103, 33)
-        Me.btnCans.TabIndex = 1
-        Me.btnCans.Text = "取消"
-        Me.btnCans.UseVisualStyleBackColor = True
+        Me.btnCancel.Font = New System.Drawing.Font("宋体", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnCancel.Location = New System.Drawing.Point(185, 171)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(103, 33)
+        Me.btnCancel.TabIndex = 1
+        Me.btnCancel.Text = "取消"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
         'frmHelp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(341, 222)
-        Me.Controls.Add(Me.btnCans)
+        Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOk)
-        Me.Controls.Add(Me.RichPan1)
+        Me.Controls.Add(Me.RichTextBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -76,7 +76,7 @@ Partial Class frmHelp
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents RichPan1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents btnCans As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnOk As System.Windows.Forms.Button
 End Class

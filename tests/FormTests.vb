@@ -170,7 +170,7 @@ Public Class FormTests
         Dim f As frmSet = MyProject.Forms.frmSet
         f.Show()
         Dim cases = {Tuple.Create(f.捐赠我们ToolStripMenuItem, "捐赠我们", "请捐赠我们", "btnOk"),
-                     Tuple.Create(f.软件更新ToolStripMenuItem, "软件更新", "下载最新版本", "btnCans"),
+                     Tuple.Create(f.软件更新ToolStripMenuItem, "软件更新", "下载最新版本", "btnCancel"),
                      Tuple.Create(f.定制功能ToolStripMenuItem, "定制功能", "定制软件", "btnOk")}
         For Each c In cases
             InDialog(Sub() c.Item1.PerformClick(),
@@ -178,7 +178,7 @@ Public Class FormTests
                          Dim help As frmHelp = MyProject.Forms.frmHelp
                          Assert.Same(help, dialog)
                          Assert.Equal(c.Item2, help.Text)
-                         Assert.Contains(c.Item3, help.RichPan1.Text)
+                         Assert.Contains(c.Item3, help.RichTextBox1.Text)
                          CType(help.Controls(c.Item4), Button).PerformClick()
                      End Sub)
             Assert.False(MyProject.Forms.frmHelp.Visible)
