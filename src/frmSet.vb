@@ -1,7 +1,7 @@
 Public Class frmSet
-    Dim Mess As String = ""
-    ReadOnly TNumber As Integer = 30
-    Dim NNumber As Integer = 0
+    Dim LastMessage As String = ""
+    ReadOnly ClearTicks As Integer = 30
+    Dim Ticks As Integer = 0
     Public Can As String = ""
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
@@ -32,15 +32,14 @@ Public Class frmSet
             Exit Sub
         End If
         ' A new text restarts the count, and so does the same text set again after it was cleared.
-        If Mess <> txtMessage.Text Then
-            NNumber = 0
-            Mess = txtMessage.Text
+        If LastMessage <> txtMessage.Text Then
+            Ticks = 0
+            LastMessage = txtMessage.Text
         End If
-        NNumber = NNumber + 1
-        ' This also catches a count that has run past TNumber.
-        If NNumber = TNumber Or NNumber > TNumber Then
+        Ticks = Ticks + 1
+        If Ticks >= ClearTicks Then
             txtMessage.Text = ""
-            Mess = ""
+            LastMessage = ""
         End If
     End Sub
 
@@ -90,8 +89,7 @@ Public Class frmSet
 
             ' With no arguments, Item(0) throws and the empty Catch keeps the settings window
             ' open; R=WinRun goes straight to the lock.
-            Dim m As String = My.Application.CommandLineArgs.Item(0)
-            If m = "R=WinRun" Then
+            If My.Application.CommandLineArgs.Item(0) = "R=WinRun" Then
                 ' Hide in Load is undone when the start shows this form, so it hides after that.
                 Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
                 frmMain.Show()
